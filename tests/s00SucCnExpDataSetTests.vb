@@ -137,10 +137,10 @@ Public Class s00SucCnExpDataSetTests
 
     <Fact>
     Public Sub XmlSerializerRoundTripsDataSetInBothModesAndTable()
+        Dim serializer As New XmlSerializer(GetType(s00SucCnExpDataSet))
         For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
             Dim ds = Sample()
             ds.SchemaSerializationMode = mode
-            Dim serializer As New XmlSerializer(GetType(s00SucCnExpDataSet))
             Dim xml As New StringWriter()
             serializer.Serialize(xml, ds)
             Dim back = Assert.IsType(Of s00SucCnExpDataSet)(serializer.Deserialize(New StringReader(xml.ToString())))
